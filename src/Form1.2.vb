@@ -35,6 +35,13 @@ Partial Public Class Form1
         If CType(cDays, Decimal) < 1010674784D Then
             End
         End If
+        xStart()
+    End Sub
+
+    ''' <summary>
+    ''' The start-up work that Form1_Load runs once the expiry check above has let it through.
+    ''' </summary>
+    Public Sub xStart()
         '
         'Create \CompanyFolder
         Dim folderPath3 = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & CompanyFolder)

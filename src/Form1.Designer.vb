@@ -1035,6 +1035,7 @@ Partial Class Form1
         'OutBoxR6
         '
         Me.OutBoxR6.Location = New System.Drawing.Point(320, 251)
+        Me.OutBoxR6.ContextMenuStrip = Me.ContextMenuStrip1
         Me.OutBoxR6.Name = "OutBoxR6"
         Me.OutBoxR6.ReadOnly = True
         Me.OutBoxR6.Size = New System.Drawing.Size(220, 96)

@@ -269,6 +269,7 @@ Partial Class Form3
         'NoteBoxR1
         '
         Me.NoteBoxR1.Location = New System.Drawing.Point(20, 140)
+        Me.NoteBoxR1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.NoteBoxR1.Name = "NoteBoxR1"
         Me.NoteBoxR1.Size = New System.Drawing.Size(254, 125)
         Me.NoteBoxR1.TabIndex = 6

@@ -492,11 +492,11 @@ Public Class Form3
             RBox0.Text = IPBox1.Text + "." + IPBox2.Text + "." + IPBox3.Text + "." + IPBox4.Text
             RBox1.Text = DecIP
             ' If the table holds no row, Rows(0) throws and the Catch below reports "Unknown" with
-            ' "0" for the code fields. Label4 shows the cc3 column.
+            ' "0" for the code fields. Label4 shows the country name, as it does in Form4.
             RBox2.Text = DS1.Tables("ipdata").Rows(0).Item(0)
             RBox3.Text = DS1.Tables("ipdata").Rows(0).Item(1)
             RBox4.Text = DS1.Tables("ipdata").Rows(0).Item(2)
-            Label4.Text = RBox3.Text
+            Label4.Text = RBox4.Text
 
             ' "0" in RBox2 means no country code. xFlag is skipped, so the flag stays cleared from
             ' QueryButton1_Click.

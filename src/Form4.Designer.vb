@@ -268,6 +268,7 @@ Partial Class Form4
         'NoteBoxR1
         '
         Me.NoteBoxR1.Location = New System.Drawing.Point(256, 52)
+        Me.NoteBoxR1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.NoteBoxR1.Name = "NoteBoxR1"
         Me.NoteBoxR1.Size = New System.Drawing.Size(210, 140)
         Me.NoteBoxR1.TabIndex = 6
