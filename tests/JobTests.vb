@@ -75,7 +75,7 @@ Public Class JobTests
                 Dim dialog = Form3()
                 Assert.True(dialog.Visible)
                 Assert.False(main.Enabled)
-                dialog.IPBox1.Text = "10" : dialog.IPBox2.Text = "1" : dialog.IPBox3.Text = "2" : dialog.IPBox4.Text = "3"
+                TypeAddress(dialog, "10.1.2.3")
                 dialog.NoteBoxR1.Text = "scanner"
                 dialog.TrackBar1.Value = 4
                 Pump()
@@ -101,7 +101,7 @@ Public Class JobTests
                 Dim main = StartBehindCheck()
                 main.IPRecordAddToolStripMenuItem.PerformClick()
                 Dim dialog = Form3()
-                dialog.IPBox1.Text = "1" : dialog.IPBox2.Text = "0" : dialog.IPBox3.Text = "0" : dialog.IPBox4.Text = "7"
+                TypeAddress(dialog, "1.0.0.7")
                 Pump()
                 dialog.QueryButton1.PerformClick()
                 Assert.Equal({"1.0.0.7", "16777223", "AU", "AUS", "AUSTRALIA", "AUSTRALIA"}, {dialog.RBox0.Text, dialog.RBox1.Text, dialog.RBox2.Text, dialog.RBox3.Text, dialog.RBox4.Text, dialog.Label4.Text})
@@ -116,9 +116,7 @@ Public Class JobTests
             Sub()
                 WriteRecords(Record("1.0.0.7", "AU", "3"))
                 Dim main = StartBehindCheck()
-                main.ListViewX.Items(0).Selected = True
-                main.IPRecordEditToolStripMenuItem.PerformClick()
-                Dim dialog = Form4()
+                Dim dialog = EditFirstRow(main)
                 Assert.Equal({"AU", "AUS", "AUSTRALIA", "0"}, {dialog.CC2Box1.Text, dialog.CC3Box1.Text, dialog.cNameBox1.Text, dialog.IndexBox1.Text})
                 Assert.Equal(3, dialog.TrackBar1.Value)
                 Assert.Contains("blocked", dialog.NoteBoxR1.Text)

@@ -57,6 +57,19 @@ Friend Module Ui
         Return Global.IPSmith.My.MyProject.Forms.Form4
     End Function
 
+    ''' <summary>Types address, such as "1.0.0.7", into the four octet boxes of the add dialog.</summary>
+    Friend Sub TypeAddress(ByVal dialog As Global.IPSmith.Form3, ByVal address As String)
+        Dim octets() As String = address.Split("."c)
+        dialog.IPBox1.Text = octets(0) : dialog.IPBox2.Text = octets(1) : dialog.IPBox3.Text = octets(2) : dialog.IPBox4.Text = octets(3)
+    End Sub
+
+    ''' <summary>Selects the first row of the main window's list and opens the edit dialog on it.</summary>
+    Friend Function EditFirstRow(ByVal main As Global.IPSmith.Form1) As Global.IPSmith.Form4
+        main.ListViewX.Items(0).Selected = True
+        main.IPRecordEditToolStripMenuItem.PerformClick()
+        Return Form4()
+    End Function
+
     ''' <summary>Lets the forms' timers and events run for a while.</summary>
     Friend Sub Pump(Optional ByVal milliseconds As Integer = 400)
         Dim stopAt As Date = Date.Now.AddMilliseconds(milliseconds)
