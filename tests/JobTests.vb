@@ -71,8 +71,7 @@ Public Class JobTests
         RunOnNewThread(
             Sub()
                 Dim main = StartBehindCheck()
-                main.IPRecordAddToolStripMenuItem.PerformClick()
-                Dim dialog = Form3()
+                Dim dialog = OpenAddDialog(main)
                 Assert.True(dialog.Visible)
                 Assert.False(main.Enabled)
                 TypeAddress(dialog, "10.1.2.3")
@@ -99,11 +98,8 @@ Public Class JobTests
             Sub()
                 MakeDataFile()
                 Dim main = StartBehindCheck()
-                main.IPRecordAddToolStripMenuItem.PerformClick()
-                Dim dialog = Form3()
-                TypeAddress(dialog, "1.0.0.7")
-                Pump()
-                dialog.QueryButton1.PerformClick()
+                Dim dialog = OpenAddDialog(main)
+                LookUp(dialog, "1.0.0.7")
                 Assert.Equal({"1.0.0.7", "16777223", "AU", "AUS", "AUSTRALIA", "AUSTRALIA"}, {dialog.RBox0.Text, dialog.RBox1.Text, dialog.RBox2.Text, dialog.RBox3.Text, dialog.RBox4.Text, dialog.Label4.Text})
                 Assert.NotNull(dialog.PictureBoxF1.Image)
                 dialog.CloseButton1.PerformClick()
@@ -213,8 +209,7 @@ Public Class JobTests
         RunOnNewThread(
             Sub()
                 Dim main = StartBehindCheck()
-                main.IPRecordAddToolStripMenuItem.PerformClick()
-                Dim dialog = Form3()
+                Dim dialog = OpenAddDialog(main)
                 Assert.Same(dialog.ContextMenuStrip1, dialog.NoteBoxR1.ContextMenuStrip)
                 dialog.ActiveControl = dialog.NoteBoxR1
                 dialog.NoteBoxR1.Text = "spam"

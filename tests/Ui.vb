@@ -63,6 +63,19 @@ Friend Module Ui
         dialog.IPBox1.Text = octets(0) : dialog.IPBox2.Text = octets(1) : dialog.IPBox3.Text = octets(2) : dialog.IPBox4.Text = octets(3)
     End Sub
 
+    ''' <summary>Opens the add dialog from the main window's menu.</summary>
+    Friend Function OpenAddDialog(ByVal main As Global.IPSmith.Form1) As Global.IPSmith.Form3
+        main.IPRecordAddToolStripMenuItem.PerformClick()
+        Return Form3()
+    End Function
+
+    ''' <summary>Types address into the add dialog and clicks Lookup once the dialog has enabled it.</summary>
+    Friend Sub LookUp(ByVal dialog As Global.IPSmith.Form3, ByVal address As String)
+        TypeAddress(dialog, address)
+        Pump()
+        dialog.QueryButton1.PerformClick()
+    End Sub
+
     ''' <summary>Selects the first row of the main window's list and opens the edit dialog on it.</summary>
     Friend Function EditFirstRow(ByVal main As Global.IPSmith.Form1) As Global.IPSmith.Form4
         main.ListViewX.Items(0).Selected = True
