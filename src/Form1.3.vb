@@ -79,11 +79,10 @@ Partial Public Class Form1
     '============================================================
     '[ITEM Menu][About...]
     Private Sub AboutMyAppToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutMyAppToolStripMenuItem.Click
-        ' ShowDialog blocks until the window closes, so the two positioning lines run only after
-        ' it has been closed.
-        Startup1.ShowDialog()
+        ' ShowDialog blocks until the window closes, so the window is placed before it.
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + ((Me.Width - Startup1.Width) / 2)
+        Startup1.ShowDialog()
     End Sub
 
     Private Sub CutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CutToolStripMenuItem.Click

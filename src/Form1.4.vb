@@ -15,25 +15,23 @@ Partial Public Class Form1
         Dim books As XmlNodeList = rstsettings.SelectNodes("ipData1/ip")
         Dim ipaddress, ipnum, cc2, cc3, cname, notes, s1, s2, s3, s4, s5, s6, x1, x2, x3 As String
         For Each book As XmlNode In books
-            ' InnerText has already decoded XML entities, so these Replace calls decode a second
-            ' time. With "&amp;" done first, a stored "&amp;lt;" becomes "&lt;" after parsing and
-            ' "<" here. Every ip element must have all fifteen children, or SelectSingleNode
-            ' returns Nothing and InnerText throws.
-            ipaddress = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("ipaddress").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            ipnum = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("ipnum").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            cc2 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("cc2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            cc3 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("cc3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            cname = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("cname").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            notes = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("notes").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            s1 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("s1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            s2 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("s2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            s3 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("s3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            s4 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("s4").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            s5 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("s5").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            s6 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("s6").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            x1 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("x1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            x2 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("x2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            x3 = Replace(Replace(Replace(Replace(Replace(book.SelectSingleNode("x3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
+            ' InnerText has already decoded XML entities. Every ip element must have all fifteen
+            ' children, or SelectSingleNode returns Nothing and InnerText throws.
+            ipaddress = book.SelectSingleNode("ipaddress").InnerText
+            ipnum = book.SelectSingleNode("ipnum").InnerText
+            cc2 = book.SelectSingleNode("cc2").InnerText
+            cc3 = book.SelectSingleNode("cc3").InnerText
+            cname = book.SelectSingleNode("cname").InnerText
+            notes = book.SelectSingleNode("notes").InnerText
+            s1 = book.SelectSingleNode("s1").InnerText
+            s2 = book.SelectSingleNode("s2").InnerText
+            s3 = book.SelectSingleNode("s3").InnerText
+            s4 = book.SelectSingleNode("s4").InnerText
+            s5 = book.SelectSingleNode("s5").InnerText
+            s6 = book.SelectSingleNode("s6").InnerText
+            x1 = book.SelectSingleNode("x1").InnerText
+            x2 = book.SelectSingleNode("x2").InnerText
+            x3 = book.SelectSingleNode("x3").InnerText
             ' "0" means empty only for the first six fields; s1 to x3 keep "0" because x1 uses it
             ' as a real rating.
             If ipaddress = "0" Then ipaddress = ""

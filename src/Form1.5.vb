@@ -311,7 +311,7 @@ Partial Public Class Form1
     ElseIf t0.ToLower = "rs" Then
       PictureBoxF1.Image = My.Resources.flag_rs
     ElseIf t0.ToLower = "ru" Then
-      PictureBoxF1.Image = My.Resources.flag_rs
+      PictureBoxF1.Image = My.Resources.flag_ru
     ElseIf t0.ToLower = "rw" Then
       PictureBoxF1.Image = My.Resources.flag_rw
     ElseIf t0.ToLower = "sa" Then

@@ -51,9 +51,9 @@ Partial Public Class Form1
                 myFName = System.IO.Path.GetFileName(myFName0)
                 If myFName = "IPData3.accdb" Then
                     ' AllDialogs shows the shell's progress and overwrite prompts for the copy.
-                    My.Computer.FileSystem.CopyFile(myFName0, dStrTo, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
-                    ' Polling starts only after CopyFile returns. With DoNothing, a cancelled copy
-                    ' raises no exception, so the timer is enabled either way.
+                    My.Computer.FileSystem.CopyFile(myFName0, dStrTo, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
+                    ' Polling starts only after CopyFile returns. A cancelled copy throws, so the
+                    ' timer is enabled only once the file has been copied.
                     dLoadTimer1.Enabled = True
                 Else
                     MsgBox("Please select a file whose name is IPData3.accdb")
@@ -63,7 +63,9 @@ Partial Public Class Form1
                 MsgBox(AppTitle & " cannot locate the selected file.")
             Catch exNoopen As System.IO.FileLoadException
                 MsgBox(AppTitle & " cannot load the selected file.")
+            Catch exCancel As OperationCanceledException
             Catch ex As Exception
+                MsgBox(AppTitle & " cannot copy the selected file." & vbCrLf & ex.Message)
             End Try
         End If
     End Sub

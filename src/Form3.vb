@@ -265,9 +265,10 @@ Public Class Form3
         If IPBox1.Text <> "" Then
             ' Stripping zeros lets "0", "00" and "000" pass through the empty-string branch. The
             ' InStr checks below reject sign and slash characters; InStr returns 0 when the
-            ' character is absent. If the outer test fails, Valid1 keeps its Integer default of 0.
+            ' character is absent. Val rejects an octet above 255. If the outer test fails, Valid1
+            ' keeps its Integer default of 0.
             If IsInteger(Replace(IPBox1.Text, "0", "")) = True Or Replace(IPBox1.Text, "0", "") = "" Then
-                If InStr(IPBox1.Text, "-") = "0" And InStr(IPBox1.Text, "/") = "0" And InStr(IPBox1.Text, "+") = "0" Then
+                If InStr(IPBox1.Text, "-") = "0" And InStr(IPBox1.Text, "/") = "0" And InStr(IPBox1.Text, "+") = "0" And Val(IPBox1.Text) <= 255 Then
                     Valid1 = 1
                 Else
                     Valid1 = 0
@@ -282,7 +283,7 @@ Public Class Form3
 
         If IPBox2.Text <> "" Then
             If IsInteger(Replace(IPBox2.Text, "0", "")) = True Or Replace(IPBox2.Text, "0", "") = "" Then
-                If InStr(IPBox2.Text, "-") = "0" And InStr(IPBox2.Text, "/") = "0" And InStr(IPBox2.Text, "+") = "0" Then
+                If InStr(IPBox2.Text, "-") = "0" And InStr(IPBox2.Text, "/") = "0" And InStr(IPBox2.Text, "+") = "0" And Val(IPBox2.Text) <= 255 Then
                     Valid2 = 1
                 Else
                     Valid2 = 0
@@ -296,7 +297,7 @@ Public Class Form3
 
         If IPBox3.Text <> "" Then
             If IsInteger(Replace(IPBox3.Text, "0", "")) = True Or Replace(IPBox3.Text, "0", "") = "" Then
-                If InStr(IPBox3.Text, "-") = "0" And InStr(IPBox3.Text, "/") = "0" And InStr(IPBox3.Text, "+") = "0" Then
+                If InStr(IPBox3.Text, "-") = "0" And InStr(IPBox3.Text, "/") = "0" And InStr(IPBox3.Text, "+") = "0" And Val(IPBox3.Text) <= 255 Then
                     Valid3 = 1
                 Else
                     Valid3 = 0
@@ -310,7 +311,7 @@ Public Class Form3
 
         If IPBox4.Text <> "" Then
             If IsInteger(Replace(IPBox4.Text, "0", "")) = True Or Replace(IPBox4.Text, "0", "") = "" Then
-                If InStr(IPBox4.Text, "-") = "0" And InStr(IPBox4.Text, "/") = "0" And InStr(IPBox4.Text, "+") = "0" Then
+                If InStr(IPBox4.Text, "-") = "0" And InStr(IPBox4.Text, "/") = "0" And InStr(IPBox4.Text, "+") = "0" And Val(IPBox4.Text) <= 255 Then
                     Valid4 = 1
                 Else
                     Valid4 = 0
@@ -391,11 +392,11 @@ Public Class Form3
         Dim request As WebRequest = WebRequest.Create("http://freegeoip.net/xml/" & strIPAddress)
         Dim Proxy1 As New WebProxy("http://freegeoip.net/xml/" & strIPAddress, True)
 
-        ' Get the response.
-        Dim response As HttpWebResponse = request.GetResponse()
         request.Timeout = 1000
 
         Try
+            ' Get the response.
+            Dim response As HttpWebResponse = request.GetResponse()
             ' Get the stream containing content returned by the server.
             Dim dataStream As Stream = response.GetResponseStream()
             ' Open the stream using a StreamReader for easy access.
@@ -507,6 +508,7 @@ Public Class Form3
             DBDA1.Dispose()
 
         Catch ex As Exception
+            connection1.Close()
 
             'error
             RBox0.Text = IPBox1.Text + "." + IPBox2.Text + "." + IPBox3.Text + "." + IPBox4.Text
@@ -673,7 +675,7 @@ Public Class Form3
             Case "qa" : PictureBoxF1.Image = My.Resources.flag_qa
             Case "ro" : PictureBoxF1.Image = My.Resources.flag_ro
             Case "rs" : PictureBoxF1.Image = My.Resources.flag_rs
-            Case "ru" : PictureBoxF1.Image = My.Resources.flag_rs
+            Case "ru" : PictureBoxF1.Image = My.Resources.flag_ru
             Case "rw" : PictureBoxF1.Image = My.Resources.flag_rw
             Case "sa" : PictureBoxF1.Image = My.Resources.flag_sa
             Case "sb" : PictureBoxF1.Image = My.Resources.flag_sb

@@ -127,8 +127,7 @@ Public Class Form4
         If NoteBoxR1.Rtf <> "" Then myNoteRR = NoteBoxR1.Rtf Else myNoteRR = "0"
         myImport = TrackBar1.Value
         Dim myUniqueID As String
-        ' The value stored in subitem 13 is only these two digits, so it has 100 possible values.
-        myUniqueID = tickCount50
+        myUniqueID = nowss
 
         Form1.ListView1.Items(iCnt).SubItems(2).Text = myCC2
         Form1.ListView1.Items(iCnt).SubItems(3).Text = myCC3
@@ -138,15 +137,14 @@ Public Class Form4
         Form1.ListView1.Items(iCnt).SubItems(13).Text = myUniqueID
 
         ' The row is updated before this block runs. If xSave, xLoad or xClear throws, the edits
-        ' stay in the ListView, only a generic message appears, and Finally still closes the
-        ' dialog.
+        ' stay in the ListView, the message gives the cause, and Finally still closes the dialog.
         Try
             Form1.Enabled = True
             Form1.xSave()
             Form1.xLoad()
             Form1.xClear()
         Catch ex As Exception
-            MsgBox("An error has occured.")
+            MsgBox("An error has occured." & vbCrLf & ex.Message)
         Finally
             Me.Close()
         End Try
@@ -334,7 +332,7 @@ Public Class Form4
             Case "qa" : PictureBoxF1.Image = My.Resources.flag_qa
             Case "ro" : PictureBoxF1.Image = My.Resources.flag_ro
             Case "rs" : PictureBoxF1.Image = My.Resources.flag_rs
-            Case "ru" : PictureBoxF1.Image = My.Resources.flag_rs
+            Case "ru" : PictureBoxF1.Image = My.Resources.flag_ru
             Case "rw" : PictureBoxF1.Image = My.Resources.flag_rw
             Case "sa" : PictureBoxF1.Image = My.Resources.flag_sa
             Case "sb" : PictureBoxF1.Image = My.Resources.flag_sb

@@ -85,7 +85,7 @@ Partial Class Startup1
         Me.MinimizeBox = False
         Me.Name = "Startup1"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "About"
         Me.ResumeLayout(False)
 

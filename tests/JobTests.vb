@@ -127,6 +127,7 @@ Public Class JobTests
                 Assert.True(main.Enabled)
                 Dim saved As XElement = XElement.Load(Path.Combine(AppDir, "ipData1.xml")).Element("ip")
                 Assert.Equal({"1.0.0.7", "de", "DEU", "GERMANY", "5"}, {saved.Element("ipaddress").Value, saved.Element("cc2").Value, saved.Element("cc3").Value, saved.Element("cname").Value, saved.Element("x1").Value})
+                Assert.StartsWith(CStr(Date.Now.Year), saved.Element("x2").Value)
                 Assert.Equal(5, main.ListViewX.Items(0).ImageIndex)
             End Sub)
     End Sub

@@ -1172,6 +1172,13 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property flag_ru() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("flag_ru", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property flag_rw() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("flag_rw", resourceCulture)
