@@ -564,9 +564,9 @@ Partial Public Class Form1
     '[SAVE DATA TO XML]
     Public Sub xSave()
         Dim vItem As ListViewItem = New ListViewItem
-        ' The writer creates or overwrites settingsxml2 in UTF-8, so the file is rewritten in full
+        ' The writer creates or overwrites dataxml in UTF-8, so the file is rewritten in full
         ' on every save.
-        Dim writer As New XmlTextWriter(settingsxml2, System.Text.Encoding.UTF8)
+        Dim writer As New XmlTextWriter(dataxml, System.Text.Encoding.UTF8)
         With writer
             .Formatting = Formatting.Indented
             .WriteStartDocument()

@@ -3,35 +3,35 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Rebuilds both lists from the file at settingsxml2. Clearing first keeps a reload from
+    ''' Rebuilds both lists from the file at dataxml. Clearing first keeps a reload from
     ''' duplicating rows.
     ''' </summary>
     Sub xLoad()
         ListView1.Items.Clear()
 
-        Dim rstsettings As New XmlDocument
-        rstsettings.Load(settingsxml2)
+        Dim xmlDoc As New XmlDocument
+        xmlDoc.Load(dataxml)
         ' The root element must be ipData1; other roots give no entries and an empty list.
-        Dim books As XmlNodeList = rstsettings.SelectNodes("ipData1/ip")
+        Dim records As XmlNodeList = xmlDoc.SelectNodes("ipData1/ip")
         Dim ipaddress, ipnum, cc2, cc3, cname, notes, s1, s2, s3, s4, s5, s6, x1, x2, x3 As String
-        For Each book As XmlNode In books
+        For Each record As XmlNode In records
             ' InnerText has already decoded XML entities. Every ip element must have all fifteen
             ' children, or SelectSingleNode returns Nothing and InnerText throws.
-            ipaddress = book.SelectSingleNode("ipaddress").InnerText
-            ipnum = book.SelectSingleNode("ipnum").InnerText
-            cc2 = book.SelectSingleNode("cc2").InnerText
-            cc3 = book.SelectSingleNode("cc3").InnerText
-            cname = book.SelectSingleNode("cname").InnerText
-            notes = book.SelectSingleNode("notes").InnerText
-            s1 = book.SelectSingleNode("s1").InnerText
-            s2 = book.SelectSingleNode("s2").InnerText
-            s3 = book.SelectSingleNode("s3").InnerText
-            s4 = book.SelectSingleNode("s4").InnerText
-            s5 = book.SelectSingleNode("s5").InnerText
-            s6 = book.SelectSingleNode("s6").InnerText
-            x1 = book.SelectSingleNode("x1").InnerText
-            x2 = book.SelectSingleNode("x2").InnerText
-            x3 = book.SelectSingleNode("x3").InnerText
+            ipaddress = record.SelectSingleNode("ipaddress").InnerText
+            ipnum = record.SelectSingleNode("ipnum").InnerText
+            cc2 = record.SelectSingleNode("cc2").InnerText
+            cc3 = record.SelectSingleNode("cc3").InnerText
+            cname = record.SelectSingleNode("cname").InnerText
+            notes = record.SelectSingleNode("notes").InnerText
+            s1 = record.SelectSingleNode("s1").InnerText
+            s2 = record.SelectSingleNode("s2").InnerText
+            s3 = record.SelectSingleNode("s3").InnerText
+            s4 = record.SelectSingleNode("s4").InnerText
+            s5 = record.SelectSingleNode("s5").InnerText
+            s6 = record.SelectSingleNode("s6").InnerText
+            x1 = record.SelectSingleNode("x1").InnerText
+            x2 = record.SelectSingleNode("x2").InnerText
+            x3 = record.SelectSingleNode("x3").InnerText
             ' "0" means empty only for the first six fields; s1 to x3 keep "0" because x1 uses it
             ' as a real rating.
             If ipaddress = "0" Then ipaddress = ""
@@ -49,21 +49,21 @@ Partial Public Class Form1
         For i = 0 To ListView1.Items.Count - 1
             ' Column 12 is x1, used as a 0 to 5 rating and the icon index; any other value shows
             ' icon 0.
-            Dim FlagVar = ListView1.Items.Item(i).SubItems(12).Text
+            Dim rating = ListView1.Items.Item(i).SubItems(12).Text
             ' The first column of each ListViewX row is empty and only shows the rating icon, so
             ' ListView1 column n appears as ListViewX column n+1.
             With ListViewX.Items.Add("")
-                If FlagVar = "0" Then
+                If rating = "0" Then
                     .ImageIndex = 0
-                ElseIf FlagVar = "1" Then
+                ElseIf rating = "1" Then
                     .ImageIndex = 1
-                ElseIf FlagVar = "2" Then
+                ElseIf rating = "2" Then
                     .ImageIndex = 2
-                ElseIf FlagVar = "3" Then
+                ElseIf rating = "3" Then
                     .ImageIndex = 3
-                ElseIf FlagVar = "4" Then
+                ElseIf rating = "4" Then
                     .ImageIndex = 4
-                ElseIf FlagVar = "5" Then
+                ElseIf rating = "5" Then
                     .ImageIndex = 5
                 Else
                     .ImageIndex = 0
@@ -138,18 +138,18 @@ Partial Public Class Form1
             OutBoxR6.Rtf = ListViewX.Items.Item(ListViewX.SelectedItems.Item(0).Index).SubItems(6).Text
             ' Column 13 is x1, the same rating value that picked the list icon; any value outside
             ' "0" to "5" shows no stars.
-            Dim FlagVar = ListViewX.Items.Item(ListViewX.SelectedItems.Item(0).Index).SubItems(13).Text
-            If FlagVar = "0" Then
+            Dim rating = ListViewX.Items.Item(ListViewX.SelectedItems.Item(0).Index).SubItems(13).Text
+            If rating = "0" Then
                 PictureBoxR1.Image = My.Resources.Star0
-            ElseIf FlagVar = "1" Then
+            ElseIf rating = "1" Then
                 PictureBoxR1.Image = My.Resources.Star1
-            ElseIf FlagVar = "2" Then
+            ElseIf rating = "2" Then
                 PictureBoxR1.Image = My.Resources.Star2
-            ElseIf FlagVar = "3" Then
+            ElseIf rating = "3" Then
                 PictureBoxR1.Image = My.Resources.Star3
-            ElseIf FlagVar = "4" Then
+            ElseIf rating = "4" Then
                 PictureBoxR1.Image = My.Resources.Star4
-            ElseIf FlagVar = "5" Then
+            ElseIf rating = "5" Then
                 PictureBoxR1.Image = My.Resources.Star5
             Else
                 PictureBoxR1.Image = My.Resources.Star0

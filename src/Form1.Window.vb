@@ -105,9 +105,9 @@ Partial Public Class Form1
             Label0a.Visible = True
         End If
 
-        settingsxml2 = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & CompanyFolder & "\" & AppFolder & "\ipData1.xml")
+        dataxml = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & CompanyFolder & "\" & AppFolder & "\ipData1.xml")
         ' xLoad runs only when ipData1.xml exists; without it the list load is skipped.
-        If File.Exists(settingsxml2) Then 'Check if the file exists
+        If File.Exists(dataxml) Then 'Check if the file exists
             xLoad()
         End If
 

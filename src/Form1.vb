@@ -86,7 +86,7 @@ Partial Public Class Form1
     ''' </summary>
     Public settingsxml0 As String
     Public settingsxml1 As String
-    Public settingsxml2 As String
+    Public dataxml As String
 
     ''' <summary>
     ''' This flag starts False for every new form instance. It is Public, so other classes can
