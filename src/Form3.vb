@@ -15,16 +15,7 @@ Public Class Form3
 
         QuitToolStripMenuItem.Enabled = False
 
-        'swap menu ids between classes Form1 and Form3
-        Dim Text32 As String
-
-        Text32 = "Adding IP address..."
-
-        If Text32 = "" Then
-            Text = Form1.AppTitle 'call app title from main form
-        Else
-            Text = Text32
-        End If
+        Text = "Adding IP address..."
 
         ' This flag on the main form is "1" while this dialog is open and is set back to "0" in
         ' FormClosed.
@@ -260,7 +251,7 @@ Public Class Form3
 
         'test validity of the string
         '1 means integer and 0 means not
-        Dim IPString1, Valid1 As Integer
+        Dim Valid1 As Integer
 
         If IPBox1.Text <> "" Then
             ' Stripping zeros lets "0", "00" and "000" pass through the empty-string branch. The
@@ -278,7 +269,7 @@ Public Class Form3
             Valid1 = 0
         End If
 
-        Dim IPString2, Valid2 As Integer
+        Dim Valid2 As Integer
         
 
         If IPBox2.Text <> "" Then
@@ -293,7 +284,7 @@ Public Class Form3
             Valid2 = 0
         End If
 
-        Dim IPString3, Valid3 As Integer
+        Dim Valid3 As Integer
 
         If IPBox3.Text <> "" Then
             If IsInteger(Replace(IPBox3.Text, "0", "")) = True Or Replace(IPBox3.Text, "0", "") = "" Then
@@ -307,7 +298,7 @@ Public Class Form3
             Valid3 = 0
         End If
 
-        Dim IPString4, Valid4 As Integer
+        Dim Valid4 As Integer
 
         If IPBox4.Text <> "" Then
             If IsInteger(Replace(IPBox4.Text, "0", "")) = True Or Replace(IPBox4.Text, "0", "") = "" Then
@@ -756,58 +747,57 @@ Public Class Form3
         DecIP = (256 * (ip1 + ip2 + ip3)) + ip4
 
         'date vars
-        Dim DateName1, DateName2, IPString1, IPString2, IPString3, str7, str8, str9, str10, str11, str12, str13, str14, str15 As String
+        Dim DateName1, DateName2, ipAddress, ipNum, notes, cc2, cc3, cname, s1, s2, s3, s4, s5, s6 As String
 
         Dim mytime As DateTime = DateTime.Now
 
         'This code makes a date-time string.
-        Dim Num4 As Integer
+        Dim tickCount As Integer
 
         ' Environment.TickCount is an Int32 count of milliseconds since start-up and turns
         ' negative after about 24.9 days. Every negative or under-100 value gives the fixed suffix
         ' "23". Otherwise the last two digits are used, e.g. 1234567 gives "67".
-        Num4 = Environment.TickCount
+        tickCount = Environment.TickCount
 
-        Dim str6 As String = ""
+        Dim tickSuffix As String = ""
 
-        If Num4 < 100 Then
+        If tickCount < 100 Then
 
-            str6 = "23"
+            tickSuffix = "23"
 
         Else
-            str6 = Microsoft.VisualBasic.Right(Num4, 2)
+            tickSuffix = Microsoft.VisualBasic.Right(tickCount, 2)
 
         End If
 
         ' The parts are not zero-padded, so month 1 day 12 and month 11 day 2 both contribute
         ' "112". The two-digit suffix is the only thing that separates entries made in the same
         ' second.
-        DateName1 = mytime.Year() & mytime.Month() & mytime.Day() & mytime.Hour() & mytime.Minute() & mytime.Second() & str6
+        DateName1 = mytime.Year() & mytime.Month() & mytime.Day() & mytime.Hour() & mytime.Minute() & mytime.Second() & tickSuffix
         DateName2 = mytime.Year() & "," & mytime.Month() & "," & mytime.Day()
 
-        IPString1 = (IPBox1.Text + "." + IPBox2.Text + "." + IPBox3.Text + "." + IPBox4.Text)
-        IPString2 = DecIP
-        str7 = RBox2.Text
-        str8 = RBox3.Text
-        str9 = RBox4.Text
-        str10 = RBox5.Text
-        str12 = RBox6.Text
-        str13 = RBox7.Text
-        str14 = RBox8.Text
-        str15 = RBox9.Text
-        str11 = RBox10.Text
+        ipAddress = (IPBox1.Text + "." + IPBox2.Text + "." + IPBox3.Text + "." + IPBox4.Text)
+        ipNum = DecIP
+        cc2 = RBox2.Text
+        cc3 = RBox3.Text
+        cname = RBox4.Text
+        s1 = RBox5.Text
+        s2 = RBox6.Text
+        s3 = RBox7.Text
+        s4 = RBox8.Text
+        s5 = RBox9.Text
+        s6 = RBox10.Text
 
         ' Notes are stored as RTF markup, so formatting is kept. "0" is stored when Rtf is empty.
         If NoteBoxR1.Rtf = "" Then
-            IPString3 = "0"
+            notes = "0"
         Else
-            IPString3 = NoteBoxR1.Rtf
+            notes = NoteBoxR1.Rtf
         End If
 
         ' This array order is the record layout: address text, decimal value, cc2, cc3, cname,
-        ' notes, then RBox5 to RBox10 in that order (str11 is RBox10 and comes last in that run),
-        ' then the rating and the two date strings.
-        Form1.ListView1.Items.Add(New ListViewItem(New String() {IPString1, IPString2, str7, str8, str9, IPString3, str10, str12, str13, str14, str15, str11, TrackBar1.Value, DateName1, DateName2}))
+        ' notes, then s1 to s6 from RBox5 to RBox10, then the rating and the two date strings.
+        Form1.ListView1.Items.Add(New ListViewItem(New String() {ipAddress, ipNum, cc2, cc3, cname, notes, s1, s2, s3, s4, s5, s6, TrackBar1.Value, DateName1, DateName2}))
 
         ' Form1 is re-enabled here and again in FormClosed, which runs on every close path.
         Form1.Enabled = True

@@ -102,39 +102,37 @@ Public Class Form4
 
         Dim dtStart As DateTime = DateTime.Now
         Dim tickCount As Int32 = System.Environment.TickCount()
-        Dim iCnt As Integer
-        Dim nowss As String
-        Dim tickCount50 As String = ""
+        Dim rowIndex As Integer
+        Dim myUniqueID As String
+        Dim tickSuffix As String = ""
         ' A TickCount below 100, including the negative values after it wraps, gives the fixed
         ' "23". Otherwise the last two digits of the count are used, so 123456 gives "56".
         If tickCount < 100 Then
-            tickCount50 = "23"
+            tickSuffix = "23"
         Else
-            tickCount50 = Microsoft.VisualBasic.Right(tickCount, 2)
+            tickSuffix = Microsoft.VisualBasic.Right(tickCount, 2)
         End If
 
         ' IndexBox1 must hold a valid row index. The text is converted here, outside the Try, so
         ' an empty or non-numeric value throws before any subitem is written.
-        iCnt = IndexBox1.Text
+        rowIndex = IndexBox1.Text
 
         Dim myCC2, mysCName, myCC3, myNoteRR, myImport As String
 
-        nowss = dtStart.Year & dtStart.Month & dtStart.Day & dtStart.Hour & dtStart.Minute & dtStart.Second & tickCount50
+        myUniqueID = dtStart.Year & dtStart.Month & dtStart.Day & dtStart.Hour & dtStart.Minute & dtStart.Second & tickSuffix
 
         If CC2Box1.Text <> "" Then myCC2 = CC2Box1.Text Else myCC2 = "0"
         If CC3Box1.Text <> "" Then myCC3 = CC3Box1.Text Else myCC3 = "0"
         If cNameBox1.Text <> "" Then mysCName = cNameBox1.Text Else mysCName = "0"
         If NoteBoxR1.Rtf <> "" Then myNoteRR = NoteBoxR1.Rtf Else myNoteRR = "0"
         myImport = TrackBar1.Value
-        Dim myUniqueID As String
-        myUniqueID = nowss
 
-        Form1.ListView1.Items(iCnt).SubItems(2).Text = myCC2
-        Form1.ListView1.Items(iCnt).SubItems(3).Text = myCC3
-        Form1.ListView1.Items(iCnt).SubItems(4).Text = mysCName
-        Form1.ListView1.Items(iCnt).SubItems(5).Text = myNoteRR
-        Form1.ListView1.Items(iCnt).SubItems(12).Text = myImport
-        Form1.ListView1.Items(iCnt).SubItems(13).Text = myUniqueID
+        Form1.ListView1.Items(rowIndex).SubItems(2).Text = myCC2
+        Form1.ListView1.Items(rowIndex).SubItems(3).Text = myCC3
+        Form1.ListView1.Items(rowIndex).SubItems(4).Text = mysCName
+        Form1.ListView1.Items(rowIndex).SubItems(5).Text = myNoteRR
+        Form1.ListView1.Items(rowIndex).SubItems(12).Text = myImport
+        Form1.ListView1.Items(rowIndex).SubItems(13).Text = myUniqueID
 
         ' The row is updated before this block runs. If xSave, xLoad or xClear throws, the edits
         ' stay in the ListView, the message gives the cause, and Finally still closes the dialog.
