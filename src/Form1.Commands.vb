@@ -563,7 +563,7 @@ Partial Public Class Form1
     '============================================================
     '[SAVE DATA TO XML]
     Public Sub xSave()
-        Dim vItem As ListViewItem = New ListViewItem
+        Dim vItem As ListViewItem
         ' The writer creates or overwrites dataxml in UTF-8, so the file is rewritten in full
         ' on every save.
         Dim writer As New XmlTextWriter(dataxml, System.Text.Encoding.UTF8)

@@ -121,7 +121,7 @@ Partial Public Class Form1
         ' Opacity goes from 1.0 to 0.2 in steps of 0.05, which is 17 frames about 5 ms apart,
         ' before End stops the process.
         For i As Integer = 100 To 20 Step -5
-            Me.Opacity = CType(i / 100, Double)
+            Me.Opacity = i / 100
             Me.Refresh()
             System.Threading.Thread.Sleep(5)
         Next
@@ -140,8 +140,8 @@ Partial Public Class Form1
             ' missing, the null reference falls into the silent catch and nothing is saved. Only a
             ' missing file shows a message.
             xmlDoc.Load(settingsxml0)
-            Dim WinWidth As XmlNode = xmlDoc.SelectSingleNode("Data/" & "WinWidth")
-            Dim WinHeight As XmlNode = xmlDoc.SelectSingleNode("Data/" & "WinHeight")
+            Dim WinWidth As XmlNode = xmlDoc.SelectSingleNode("Data/WinWidth")
+            Dim WinHeight As XmlNode = xmlDoc.SelectSingleNode("Data/WinHeight")
             WinWidth.InnerText = CType(Me.Width, String)
             WinHeight.InnerText = CType(Me.Height, String)
             xmlDoc.Save(settingsxml0)
@@ -164,8 +164,8 @@ Partial Public Class Form1
         Dim xmlDoc As New XmlDocument
         Try
             xmlDoc.Load(settingsxml0)
-            Dim WinLeft As XmlNode = xmlDoc.SelectSingleNode("Data/" & "WinLeft")
-            Dim WinTop As XmlNode = xmlDoc.SelectSingleNode("Data/" & "WinTop")
+            Dim WinLeft As XmlNode = xmlDoc.SelectSingleNode("Data/WinLeft")
+            Dim WinTop As XmlNode = xmlDoc.SelectSingleNode("Data/WinTop")
             WinLeft.InnerText = CType(Me.Left, String)
             WinTop.InnerText = CType(Me.Top, String)
             xmlDoc.Save(settingsxml0)
@@ -197,7 +197,7 @@ Partial Public Class Form1
         ' This runs 101 frames from 1.0 down to 0.0. Sleep(0) only yields the thread, so the speed
         ' depends on how long Refresh takes.
         For i As Integer = 100 To 0 Step -1
-            Me.Opacity = CType(i / 100, Double)
+            Me.Opacity = i / 100
             Me.Refresh()
             System.Threading.Thread.Sleep(0)
         Next
